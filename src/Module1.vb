@@ -6,9 +6,10 @@ Module Module1
     '====Strings Real Path====
     Public AppPath As String = My.Application.Info.DirectoryPath 'AppPath = application folder
     ''' <summary>
-    ''' Ends with a backslash, so image file names are appended directly.
+    ''' Ends with a separator, so image file names are appended directly. Forward slashes, which
+    ''' Windows takes too, because Image.FromFile hands the path to GDI+ unmapped under Mono.
     ''' </summary>
-    Public ResPath As String = AppPath & "\Launcher\ResSky\" 'ResPath = Images resource folder
+    Public ResPath As String = AppPath & "/Launcher/ResSky/" 'ResPath = Images resource folder
     ''' <summary>
     ''' No trailing backslash, so file names appended to ConfPath begin with "\".
     ''' </summary>
