@@ -128,7 +128,7 @@ Public Class Form1
         Shell(ModOptPath, 2)
     End Sub
     Private Sub Button_ModWork_Click(sender As Object, e As EventArgs) Handles But_ModWork.Click
-        Shell(AppPath & "Mod Worker.exe", 2)
+        Shell(AppPath & "\Mod Worker.exe", 2)
     End Sub
     Private Sub But_T5e_Click(sender As Object, e As EventArgs) Handles But_T5e.Click
         Shell(T5ePath, 2)
