@@ -15,7 +15,7 @@ Public Class Form3
 
     End Sub
 
-    Private Sub ComboBox2_SelectionChangeCommitted(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ComboBox2_SelectionChangeCommitted(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox2.SelectionChangeCommitted
 
         If ComboBox2.SelectedItem = "Английский" Then
             SaveIni("General", "ENGLISH", "sLanguage", IniSky)
