@@ -8,12 +8,12 @@ Imports System.Reflection
 Module Launcher
 
     ''' <summary>
-    ''' Writes Settings.ini with the given [Skyrim] lines after the shipped defaults, the game's
+    ''' Writes Settings.ini with the given [Skyrim] lines before the shipped defaults, the game's
     ''' two INI files, loads them as the launcher's start does and shows the launcher.
     ''' </summary>
     Function Start(ParamArray lines() As String) As Form1
-        File.WriteAllText(IniLaunSet, "[Skyrim]" & vbCrLf & "Use SKSE=False" & vbCrLf & "FNIS=User" & vbCrLf &
-                          String.Join(vbCrLf, lines) & vbCrLf)
+        File.WriteAllText(IniLaunSet, "[Skyrim]" & vbCrLf & String.Join(vbCrLf, lines) & vbCrLf &
+                          "Use SKSE=False" & vbCrLf & "FNIS=User" & vbCrLf)
         Directory.CreateDirectory(ConfPath)
         File.WriteAllText(IniSky, "[General]" & vbCrLf & "sLanguage=ENGLISH" & vbCrLf & "[Display]" & vbCrLf &
                           "iPresentInterval=1" & vbCrLf & "[MapMenu]" & vbCrLf & "fMapWorldMaxHeight=60000" & vbCrLf &
