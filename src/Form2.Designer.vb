@@ -419,7 +419,7 @@ Partial Class Form2
         Me.Label13.Name = "Label13"
         Me.Label13.Size = New System.Drawing.Size(121, 21)
         Me.Label13.TabIndex = 31
-        Me.Label13.Text = "Contents Optimizer:"
+        Me.Label13.Text = "Оптимизатор:"
         Me.Label13.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
         'TextBox8
