@@ -5,9 +5,8 @@
 Public Class Form2
 
     ''' <summary>
-    ''' Shows the current values each time the window is activated. A missing or empty key comes
-    ''' back from LoadIni padded with Chr(0), which the path fields show as empty. Setting a path
-    ''' field raises its TextChanged, which writes the value back.
+    ''' Shows the current values each time the window is activated. Setting a path field raises
+    ''' its TextChanged, which writes the value back.
     ''' </summary>
     Private Sub Form2_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Activated
 
@@ -31,14 +30,14 @@ Public Class Form2
         Else
             ComboBox3.SelectedItem = "Сверху"
         End If
-        TextBox1.Text = BGPath.Trim(Chr(0))
-        TextBox2.Text = T5ePath.Trim(Chr(0))
-        TextBox3.Text = EspPath.Trim(Chr(0))
-        TextBox4.Text = ScrPath.Trim(Chr(0))
-        TextBox5.Text = SetMenPath.Trim(Chr(0))
-        TextBox6.Text = UnfPath.Trim(Chr(0))
-        TextBox7.Text = MulXwmPath.Trim(Chr(0))
-        TextBox8.Text = ModOptPath.Trim(Chr(0))
+        TextBox1.Text = BGPath
+        TextBox2.Text = T5ePath
+        TextBox3.Text = EspPath
+        TextBox4.Text = ScrPath
+        TextBox5.Text = SetMenPath
+        TextBox6.Text = UnfPath
+        TextBox7.Text = MulXwmPath
+        TextBox8.Text = ModOptPath
 
     End Sub
 

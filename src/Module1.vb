@@ -58,9 +58,8 @@ Module Module1
         Dim TheSize As Integer
         TheSize = GetPrivateProfileString(Section, Param, "", ReadString, 255, MyPath)
         ' The API returns the number of characters copied. Trimming to that count drops the
-        ' trailing Chr(0) padding. When it returns 0 (key missing or empty), the whole
-        ' 255-character Chr(0) buffer is returned as is.
-        If TheSize <> 0 Then ReadString = Left$(ReadString, TheSize)
+        ' trailing Chr(0) padding, and gives "" when the key is missing or empty.
+        ReadString = Left$(ReadString, TheSize)
         LoadIni = ReadString
     End Function
 
@@ -101,7 +100,7 @@ Module Module1
     'Setting variables and Load settings from Settings.ini
     Sub LoadSettings()
         ' All launcher tool paths come from the [Skyrim] section of Settings.ini. A missing key
-        ' yields the padded string from LoadIni, not a path.
+        ' yields an empty string from LoadIni, not a path.
         SKSE = LoadIni("Skyrim", "Use SKSE", IniLaunSet) 'SKSE variable for checkbox "Play with SKSE"
         PosPan = LoadIni("Skyrim", "PosPan", IniLaunSet) 'Position panel button
         PosButX = LoadIni("Skyrim", "PosButX", IniLaunSet) 'Position form when paunch game by horizont

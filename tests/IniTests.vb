@@ -4,11 +4,12 @@ Public Class IniTests
     Private ReadOnly Ini As String = ConfPath & "\IniTests.ini"
 
     <Fact>
-    Public Sub MissingKeyGivesThePaddedBuffer()
+    Public Sub MissingOrEmptyKeyGivesAnEmptyString()
         Directory.CreateDirectory(ConfPath)
-        File.WriteAllText(Ini, "[Display]" & vbCrLf & "iSize W=1280" & vbCrLf)
-        Assert.Equal(StrDup(255, Chr(0)), LoadIni("Display", "iSize H", Ini))
-        Assert.Equal(StrDup(255, Chr(0)), LoadIni("Display", "iSize W", Ini & ".absent"))
+        File.WriteAllText(Ini, "[Display]" & vbCrLf & "iSize W=1280" & vbCrLf & "iSize H=" & vbCrLf)
+        Assert.Equal("", LoadIni("Display", "iSize H", Ini))
+        Assert.Equal("", LoadIni("Display", "bFull Screen", Ini))
+        Assert.Equal("", LoadIni("Display", "iSize W", Ini & ".absent"))
     End Sub
 
     <Fact>
