@@ -77,7 +77,7 @@ Module Module1
         Try
             ' FileMode.Open throws if the file is absent, which the Catch below turns into a
             ' message box.
-            Dim fs As New System.IO.FileStream(Filename, IO.FileMode.Open)
+            Dim fs As New System.IO.FileStream(Filename, IO.FileMode.Open, IO.FileAccess.Read)
             Dim br As New System.IO.BinaryReader(fs)
             Dim bytes() As Byte = New Byte() {}
             ' CInt limits the read to files under 2 GB. Larger lengths overflow and end in the

@@ -38,6 +38,28 @@ Module Launcher
         Loop While Now < until
     End Sub
 
+    ''' <summary>
+    ''' Runs the action and closes each message box that it shows, as a user would; returns their
+    ''' captions.
+    ''' </summary>
+    Function MessagesShown(ByVal action As Action) As String
+        Dim shown = ""
+        Dim closer As New Timer With {.Interval = 200}
+        AddHandler closer.Tick, Sub()
+                                    For Each box In Application.OpenForms.Cast(Of Form).Where(Function(f) f.Modal).ToList()
+                                        shown &= box.Text
+                                        box.Close()
+                                    Next
+                                End Sub
+        closer.Start()
+        Try
+            action()
+        Finally
+            closer.Dispose()
+        End Try
+        Return shown
+    End Function
+
     ''' <summary>Raises a control's event as Windows Forms does, through its protected On... method.</summary>
     Sub Raise(ByVal target As Control, ByVal method As String, Optional ByVal args As EventArgs = Nothing)
         target.GetType().GetMethod(method, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(target, {If(args, EventArgs.Empty)})

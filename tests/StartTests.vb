@@ -25,6 +25,21 @@ Public Class StartTests
     End Sub
 
     <Fact>
+    Public Sub FormLoadShowsTheBackgroundThatSettingsNameWhileAnotherProgramReadsIt()
+        Dim background = ConfPath & "\Background.png"
+        Directory.CreateDirectory(ConfPath)
+        Using picture As New Drawing.Bitmap(3, 2), stream As FileStream = File.Create(background)
+            picture.Save(stream, Drawing.Imaging.ImageFormat.Png)
+        End Using
+        Using viewer As New FileStream(background, FileMode.Open, FileAccess.Read, FileShare.Read)
+            Program.Forms.Form1.Close()
+            Dim launcher As Form1 = Nothing
+            Assert.Equal("", MessagesShown(Sub() launcher = Start("Background=" & background)))
+            Assert.Equal(New Drawing.Size(3, 2), launcher.BackgroundImage.Size)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub ToolColumnShowsPresentToolsAndClosesUpOverMissingOnes()
         Dim launcher = Start("Tes5Edit=" & StandIn(), "EspLocal=" & SkyPath & "missing.exe")
 
