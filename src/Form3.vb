@@ -354,21 +354,22 @@ Public Class Form3
     Private Sub But_SkyPre_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles But_SkyPre.Click
 
         ' The path must end in "Notepad++" with no trailing backslash, because "\Notepad++.exe" is
-        ' appended directly. The check is case-sensitive. Any other value opens Notepad from the
-        ' Windows folder.
-        If NppPath.EndsWith("Notepad++") Then
-            Process.Start(NppPath & "\Notepad++.exe", IniSkyPre)
+        ' appended directly. The check is case-sensitive. Any other value, or none when Notepad++
+        ' is not installed, opens Notepad from the Windows folder. The INI path is quoted, as it
+        ' holds a space ("My Games").
+        If NppPath IsNot Nothing AndAlso NppPath.EndsWith("Notepad++") Then
+            Process.Start(NppPath & "\Notepad++.exe", """" & IniSkyPre & """")
         Else
-            Process.Start(Environment.GetFolderPath(Environment.SpecialFolder.Windows) & "\Notepad.exe", IniSkyPre)
+            Process.Start(Environment.GetFolderPath(Environment.SpecialFolder.Windows) & "\Notepad.exe", """" & IniSkyPre & """")
         End If
     End Sub
 
     Private Sub But_Sky_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles But_Sky.Click
 
-        If NppPath.EndsWith("Notepad++") Then
-            Process.Start(NppPath & "\Notepad++.exe", IniSky)
+        If NppPath IsNot Nothing AndAlso NppPath.EndsWith("Notepad++") Then
+            Process.Start(NppPath & "\Notepad++.exe", """" & IniSky & """")
         Else
-            Process.Start(Environment.GetFolderPath(Environment.SpecialFolder.Windows) & "\Notepad.exe", IniSky)
+            Process.Start(Environment.GetFolderPath(Environment.SpecialFolder.Windows) & "\Notepad.exe", """" & IniSky & """")
         End If
     End Sub
 

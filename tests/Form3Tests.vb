@@ -73,13 +73,17 @@ Public Class Form3Tests
     End Sub
 
     <Fact>
-    Public Sub IniButtonsOpenTheFilesInNotepadPlusPlus()
+    Public Sub IniButtonsOpenTheFilesInNotepadPlusPlusOrNotepad()
         Dim configurator = Open()
         Try
             configurator.But_Sky.PerformClick()
-            Assert.Matches("/Notepad\+\+/Notepad\+\+\.exe .*Skyrim\.ini$", Started(5000))
+            Assert.EndsWith("/Notepad++/Notepad++.exe " & IniSky & vbLf, Started(5000))
             configurator.But_SkyPre.PerformClick()
-            Assert.Matches("/Notepad\+\+/Notepad\+\+\.exe .*SkyrimPrefs\.ini$", Started(5000))
+            Assert.EndsWith("/Notepad++/Notepad++.exe " & IniSkyPre & vbLf, Started(5000))
+
+            ' Without Notepad++ they turn to Notepad, which is not on this machine.
+            NppPath = Nothing
+            Assert.IsType(Of ComponentModel.Win32Exception)(Record.Exception(Sub() configurator.But_Sky.PerformClick()))
         Finally
             configurator.Close()
         End Try
