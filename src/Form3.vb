@@ -114,7 +114,9 @@ Public Class Form3
         TextBox5.SelectionLength = 0
         ' ResPath is joined to the file name with no separator, so it must end with one.
         ' Image.FromFile throws if the file is missing.
+        But_Sky.BackgroundImage?.Dispose()
         But_Sky.BackgroundImage = Image.FromFile(ResPath & "pref_sky.png")
+        But_SkyPre.BackgroundImage?.Dispose()
         But_SkyPre.BackgroundImage = Image.FromFile(ResPath & "pref_skypre.png")
 
     End Sub
@@ -379,24 +381,28 @@ Public Class Form3
     ''' </summary>
     Private Sub But_SkyPre_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles But_SkyPre.MouseHover
 
+        But_SkyPre.BackgroundImage?.Dispose()
         But_SkyPre.BackgroundImage = Image.FromFile(ResPath & "pref_skypre_h.png")
 
     End Sub
 
     Private Sub But_SkyPre_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles But_SkyPre.MouseLeave
 
+        But_SkyPre.BackgroundImage?.Dispose()
         But_SkyPre.BackgroundImage = Image.FromFile(ResPath & "pref_skypre.png")
 
     End Sub
 
     Private Sub But_Sky_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles But_Sky.MouseHover
 
+        But_Sky.BackgroundImage?.Dispose()
         But_Sky.BackgroundImage = Image.FromFile(ResPath & "pref_sky_h.png")
 
     End Sub
 
     Private Sub But_Sky_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles But_Sky.MouseLeave
 
+        But_Sky.BackgroundImage?.Dispose()
         But_Sky.BackgroundImage = Image.FromFile(ResPath & "pref_sky.png")
 
     End Sub
