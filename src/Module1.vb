@@ -105,7 +105,7 @@ Module Module1
         PosPan = LoadIni("Skyrim", "PosPan", IniLaunSet) 'Position panel button
         PosButX = LoadIni("Skyrim", "PosButX", IniLaunSet) 'Position form when paunch game by horizont
         PosButY = LoadIni("Skyrim", "PosButY", IniLaunSet) 'Position form when paunch game by vertical
-        FNIS = LoadIni("Skyrim", "FNIS", IniLaunSet) 'FNIS path
+        FNIS = LoadIni("Skyrim", "FNIS", IniLaunSet) 'FNIS generator: User or Modder
         BGPath = LoadIni("Skyrim", "Background", IniLaunSet) 'Background path
         T5ePath = LoadIni("Skyrim", "Tes5Edit", IniLaunSet) 'TES5EDIT.exe path
         MulXwmPath = LoadIni("Skyrim", "MultiXwm", IniLaunSet) 'MultiXwm.exe path
@@ -292,14 +292,14 @@ Module Module1
 
         '====FNIS====
         'If exists FNIS then button FNIS on form1 and activated button "Personal mod and patch" on form1
-        'See path FNIS in Settings.ini
+        'FNIS in Settings.ini picks the generator that the button starts
         If System.IO.File.Exists(SkyPath & "\Data\Tools\GenerateFNIS_for_Users\GenerateFNISforUsers.exe") = False Then
             Form1.But_Fnis.Height = 0
             Form1.But_ModWork.Top = Form1.But_Fnis.Top
         Else
             Form1.But_Fnis.Height = 30
             Form1.But_ModWork.Top = Form1.But_Fnis.Top + Form1.But_Fnis.Height + 1
-            Form1.ToolTip1.SetToolTip(Form1.But_Fnis, "Будет запущено: " & vbNewLine & FNIS)
+            Form1.ToolTip1.SetToolTip(Form1.But_Fnis, "Будет запущено: " & vbNewLine & SkyPath & If(FNIS = "Modder", "\Data\Tools\GenerateFNIS_for_Modders\generatefnisformodders.exe", "\Data\Tools\GenerateFNIS_for_Users\GenerateFNISforUsers.exe"))
             Form1.But_Fnis.BackgroundImage = Image.FromFile(ResPath & "but_fnis.png")
         End If
 
