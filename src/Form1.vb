@@ -88,23 +88,22 @@ Public Class Form1
         End If
     End Sub
     Private Sub But_Game_Click(sender As Object, e As EventArgs) Handles But_Game.Click
-        ' By Shell's AppWinStyle values, the loader starts with style 0 (hidden) and the other
-        ' programs here with 2 (minimized with focus). A missing file makes Shell throw from the
-        ' click handler.
+        ' The loader starts hidden and the other programs here minimized with focus. A missing
+        ' file makes Shell throw from the click handler.
         If SKSE = True Then
-            Shell(SkyPath & "\skse_loader.exe", 0)
+            Shell(SkyPath & "\skse_loader.exe", AppWinStyle.Hide)
         Else
-            Shell(SkyPath & "\TESV.exe", 2)
+            Shell(SkyPath & "\TESV.exe", AppWinStyle.MinimizedFocus)
         End If
     End Sub
     Private Sub But_CreKit_Click(sender As Object, e As EventArgs) Handles But_CreKit.Click
-        Shell(SkyPath & "\CreationKit.exe", 2)
+        Shell(SkyPath & "\CreationKit.exe", AppWinStyle.MinimizedFocus)
     End Sub
     Private Sub But_WBash_Click(sender As Object, e As EventArgs) Handles But_WBash.Click
-        Shell(SkyPath & "\Mopy\Wrye Bash.exe", 2)
+        Shell(SkyPath & "\Mopy\Wrye Bash.exe", AppWinStyle.MinimizedFocus)
     End Sub
     Private Sub But_Smc_Click(sender As Object, e As EventArgs) Handles But_Smc.Click
-        Shell(SkyPath & "\SMC.exe", 2)
+        Shell(SkyPath & "\SMC.exe", AppWinStyle.MinimizedFocus)
     End Sub
     Private Sub But_Fnis_Click(sender As Object, e As EventArgs) Handles But_Fnis.Click
         ' Any FNIS value other than "User" or "Modder" makes this click do nothing. Shell without
@@ -116,28 +115,28 @@ Public Class Form1
         End If
     End Sub
     Private Sub But_MulXwm_Click(sender As Object, e As EventArgs) Handles But_MulXwm.Click
-        Shell(MulXwmPath, 2)
+        Shell(MulXwmPath, AppWinStyle.MinimizedFocus)
     End Sub
     Private Sub But_Scr_Click(sender As Object, e As EventArgs) Handles But_Scr.Click
-        Shell(ScrPath, 2)
+        Shell(ScrPath, AppWinStyle.MinimizedFocus)
     End Sub
     Private Sub But_SetMen_Click(sender As Object, e As EventArgs) Handles But_SetMen.Click
-        Shell(SetMenPath, 2)
+        Shell(SetMenPath, AppWinStyle.MinimizedFocus)
     End Sub
     Private Sub But_Smco_Click(sender As Object, e As EventArgs) Handles But_ModOpt.Click
-        Shell(ModOptPath, 2)
+        Shell(ModOptPath, AppWinStyle.MinimizedFocus)
     End Sub
     Private Sub Button_ModWork_Click(sender As Object, e As EventArgs) Handles But_ModWork.Click
-        Shell(AppPath & "\Mod Worker.exe", 2)
+        Shell(AppPath & "\Mod Worker.exe", AppWinStyle.MinimizedFocus)
     End Sub
     Private Sub But_T5e_Click(sender As Object, e As EventArgs) Handles But_T5e.Click
-        Shell(T5ePath, 2)
+        Shell(T5ePath, AppWinStyle.MinimizedFocus)
     End Sub
     Private Sub But_Unf_Click(sender As Object, e As EventArgs) Handles But_Unf.Click
-        Shell(UnfPath, 2)
+        Shell(UnfPath, AppWinStyle.MinimizedFocus)
     End Sub
     Private Sub But_Esp_Click(sender As Object, e As EventArgs) Handles But_Esp.Click
-        Shell(EspPath, 2)
+        Shell(EspPath, AppWinStyle.MinimizedFocus)
     End Sub
     Private Sub But_PrefGame_Click(sender As Object, e As EventArgs) Handles But_PrefGame.Click
         If Form2.Visible = False And My.Computer.Screen.Bounds.Width >= 1280 Then
