@@ -123,10 +123,10 @@ Public Class Form1
     Private Sub But_SetMen_Click(sender As Object, e As EventArgs) Handles But_SetMen.Click
         Shell(SetMenPath, AppWinStyle.MinimizedFocus)
     End Sub
-    Private Sub But_Smco_Click(sender As Object, e As EventArgs) Handles But_ModOpt.Click
+    Private Sub But_ModOpt_Click(sender As Object, e As EventArgs) Handles But_ModOpt.Click
         Shell(ModOptPath, AppWinStyle.MinimizedFocus)
     End Sub
-    Private Sub Button_ModWork_Click(sender As Object, e As EventArgs) Handles But_ModWork.Click
+    Private Sub But_ModWork_Click(sender As Object, e As EventArgs) Handles But_ModWork.Click
         Shell(AppPath & "\Mod Worker.exe", AppWinStyle.MinimizedFocus)
     End Sub
     Private Sub But_T5e_Click(sender As Object, e As EventArgs) Handles But_T5e.Click
