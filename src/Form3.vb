@@ -242,17 +242,17 @@ Public Class Form3
     End Sub
 
     ''' <summary>
-    ''' Backspace (ChrW(8)) is let through whatever the check above decided, so a digit can always
-    ''' be erased.
+    ''' Only digits are typed. Backspace is let through whatever the digit check decided, so a
+    ''' digit can always be erased.
     ''' </summary>
     Private Sub TextBox3_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox3.KeyPress
 
         Dim reg As New Regex("^[0-9]+$")
-        If reg.IsMatch(e.KeyChar.ToString) >= 0 Then
+        If Not reg.IsMatch(e.KeyChar.ToString) Then
             e.Handled = True
             Beep()
         End If
-        If e.KeyChar = ChrW(8) Then
+        If e.KeyChar = ControlChars.Back Then
             e.Handled = False
         End If
 
@@ -271,11 +271,11 @@ Public Class Form3
     Private Sub TextBox4_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox4.KeyPress
 
         Dim reg As New Regex("^[0-9]+$")
-        If reg.IsMatch(e.KeyChar.ToString) >= 0 Then
+        If Not reg.IsMatch(e.KeyChar.ToString) Then
             e.Handled = True
             Beep()
         End If
-        If e.KeyChar = ChrW(8) Then
+        If e.KeyChar = ControlChars.Back Then
             e.Handled = False
         End If
 
@@ -304,11 +304,11 @@ Public Class Form3
     Private Sub TextBox1_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox1.KeyPress
 
         Dim reg As New Regex("^[0-9]+$")
-        If reg.IsMatch(e.KeyChar.ToString) >= 0 Then
+        If Not reg.IsMatch(e.KeyChar.ToString) Then
             e.Handled = True
             Beep()
         End If
-        If e.KeyChar = ChrW(8) Then
+        If e.KeyChar = ControlChars.Back Then
             e.Handled = False
         End If
 
@@ -317,11 +317,11 @@ Public Class Form3
     Private Sub TextBox2_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox2.KeyPress
 
         Dim reg As New Regex("^[0-9]+$")
-        If reg.IsMatch(e.KeyChar.ToString) >= 0 Then
+        If Not reg.IsMatch(e.KeyChar.ToString) Then
             e.Handled = True
             Beep()
         End If
-        If e.KeyChar = ChrW(8) Then
+        If e.KeyChar = ControlChars.Back Then
             e.Handled = False
         End If
 
