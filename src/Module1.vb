@@ -54,11 +54,11 @@ Module Module1
     Function LoadIni(ByVal Section As String, ByVal Param As String, ByVal MyPath As String) As String
 
         'Load Settings.ini et save in setting string
-        Dim ReadString As String = StrDup(255, Chr(0))
+        Dim ReadString As String = StrDup(255, ControlChars.NullChar)
         Dim TheSize As Integer
         TheSize = GetPrivateProfileString(Section, Param, "", ReadString, 255, MyPath)
         ' The API returns the number of characters copied. Trimming to that count drops the
-        ' trailing Chr(0) padding, and gives "" when the key is missing or empty.
+        ' trailing null padding, and gives "" when the key is missing or empty.
         ReadString = Left$(ReadString, TheSize)
         LoadIni = ReadString
     End Function
@@ -79,7 +79,7 @@ Module Module1
             ' message box.
             Dim fs As New System.IO.FileStream(Filename, IO.FileMode.Open, IO.FileAccess.Read)
             Dim br As New System.IO.BinaryReader(fs)
-            Dim bytes() As Byte = New Byte() {}
+            Dim bytes() As Byte
             ' CInt limits the read to files under 2 GB. Larger lengths overflow and end in the
             ' Catch.
             bytes = br.ReadBytes(CInt(fs.Length))
@@ -93,7 +93,7 @@ Module Module1
             Dim Img As System.Drawing.Image = System.Drawing.Image.FromStream(ms)
             If Img IsNot Nothing Then Form1.BackgroundImage = Img
         Catch ex As Exception
-            MessageBox.Show(ex.Message.ToString, "Info")
+            MessageBox.Show(ex.Message, "Info")
         End Try
     End Sub
 
